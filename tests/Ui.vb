@@ -1,0 +1,92 @@
+Imports System.Reflection
+Imports System.Threading
+Imports aClipboard_Manager
+Imports aClipboard_Manager.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test on one STA thread, where the program's forms live: My.Forms keeps its default
+''' instances per thread, and Customization captures MainForm once. MainForm is started there once,
+''' as the program starts it, with the Introduction already seen.
+''' </summary>
+Module Ui
+    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly Worker As Thread = StartWorker()
+
+    Private Function StartWorker() As Thread
+        Dim t As New Thread(Sub()
+                                For Each job In Work.GetConsumingEnumerable()
+                                    job()
+                                Next
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Work.Add(Sub()
+                     MySettings.Default.Reset()
+                     MySettings.Default.FirstTimeStartup = False
+                     Main.Show()
+                     Application.DoEvents()
+                 End Sub)
+        Return t
+    End Function
+
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Public ReadOnly Property Main As MainForm
+        Get
+            Return MyProject.Forms.MainForm
+        End Get
+    End Property
+
+    ''' <summary>Calls a form's private member, as its event or timer would.</summary>
+    Public Function CallPrivate(ByVal target As Object, ByVal name As String, ParamArray args As Object()) As Object
+        Dim method = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance)
+        If args.Length = 0 And method.GetParameters().Length = 2 Then args = {target, EventArgs.Empty}
+        Try
+            Return method.Invoke(target, args)
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
+        End Try
+    End Function
+
+    Public Function GetPrivate(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+    End Function
+
+    ''' <summary>Puts text on the clipboard, as another program would, and lets MainForm poll it.</summary>
+    Public Sub CopyFromOutside(ByVal text As String)
+        Clipboard.SetText(text)
+        Main.ClipboardRefresh_timer.Enabled = True
+        CallPrivate(Main, "ClipboardRefresh_timer_Tick")
+    End Sub
+
+    ''' <summary>The list as the Clear button leaves it, then the given texts copied in order.</summary>
+    Public Sub StartWith(ParamArray texts As String())
+        CallPrivate(Main, "Clear_button_Click")
+        For Each copied In texts
+            CopyFromOutside(copied)
+        Next
+    End Sub
+
+    Public Function Rows() As String()
+        Return Main.ClipboardList.Items.Cast(Of String)().ToArray()
+    End Function
+End Module
