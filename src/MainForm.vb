@@ -134,7 +134,7 @@ Public Class MainForm
     End Sub
 
     Private Sub System_tray_icon_Click(sender As Object, e As System.EventArgs) Handles System_tray_icon.Click
-        If WindowState <> FormWindowState.Minimized Then
+        If MainForm_Minimized = False Then
             WindowState = FormWindowState.Minimized
             MainForm_hide()
         Else

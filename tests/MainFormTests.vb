@@ -1,3 +1,4 @@
+Imports aClipboard_Manager
 Imports aClipboard_Manager.My
 
 Public Class MainFormTests
@@ -80,6 +81,93 @@ Public Class MainFormTests
                 Main.TextEdit.Text = ""
                 CallPrivate(Main, "TextEdit_LostFocus")
                 Assert.Equal("A", Main.TextEdit.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Copy_button_adds_the_edited_text_once()
+        Run(Sub()
+                StartWith("x")
+                Main.TextEdit.Text = "x edited"
+                CallPrivate(Main, "Copy_button_Click")
+                Assert.Equal({"x", "x edited"}, Rows())
+                Assert.Equal(1, Main.ClipboardList.SelectedIndex)
+                Assert.Equal("x edited", Clipboard.GetText())
+
+                Main.TextEdit.Text = "x"
+                CallPrivate(Main, "Copy_button_Click")
+                Assert.Equal({"x", "x edited"}, Rows())
+                Assert.Equal(0, Main.ClipboardList.SelectedIndex)
+
+                Main.TextEdit.Text = ""
+                CallPrivate(Main, "Copy_button_Click")
+                Assert.Equal("x", Main.TextEdit.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Delete_key_removes_the_row_and_selects_its_neighbour()
+        Run(Sub()
+                Dim delete As New KeyEventArgs(Keys.Delete)
+                StartWith("a", "b", "c")
+                Main.ClipboardList.SelectedIndex = 1
+                CallPrivate(Main, "ClipboardList_KeyUp", Main.ClipboardList, delete)
+                Assert.Equal({"a", "c"}, Rows())
+                Assert.Equal(1, Main.ClipboardList.SelectedIndex)
+                Assert.Equal("c", Clipboard.GetText())
+
+                CallPrivate(Main, "ClipboardList_KeyUp", Main.ClipboardList, delete)
+                Assert.Equal({"a"}, Rows())
+                Assert.Equal(0, Main.ClipboardList.SelectedIndex)
+                Assert.EndsWith(" - 1 item(s)", Main.System_tray_icon.Text)
+
+                CallPrivate(Main, "ClipboardList_KeyUp", Main.ClipboardList, delete)
+                Assert.Equal({"<No clipboard found>"}, Rows())
+                Assert.EndsWith(" - No item(s)", Main.System_tray_icon.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Clear_button_leaves_the_placeholder_until_the_next_copy()
+        Run(Sub()
+                StartWith("kept", "also kept")
+                CallPrivate(Main, "Clear_button_Click")
+                Assert.Equal({"<No clipboard found>"}, Rows())
+                Assert.Empty(Hidden().Items)
+                Assert.False(Main.ClipboardList.Enabled)
+                Assert.False(Main.TextEdit.Enabled)
+                Assert.Equal("", Clipboard.GetText())
+
+                CopyFromOutside("fresh")
+                Assert.Equal({"fresh"}, Rows())
+                Assert.True(Main.ClipboardList.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tray_icon_hides_and_shows_and_resizing_lays_out_again()
+        Run(Sub()
+                CallPrivate(Main, "System_tray_icon_Click")
+                Assert.False(Main.Visible)
+                CallPrivate(Main, "System_tray_icon_Click")
+                Assert.True(Main.Visible)
+                Assert.Equal(FormWindowState.Normal, Main.WindowState)
+                Assert.Equal(Customization.MinSizeX, Main.ClientSize.Width)
+
+                Main.ClientSize = New Size(300, 400)
+                Application.DoEvents()
+                Assert.Equal(MyProject.Application.Info.AssemblyName, Main.Text)
+                Assert.Equal(300, Main.ClipboardList.Width)
+                Main.ClientSize = New Size(200, 400)
+                Application.DoEvents()
+                Assert.Equal("aC.M", Main.Text)
+                Assert.Equal(200 - 32 * Customization.FormScale, Main.TextEdit.Width)
+
+                Main.WindowState = FormWindowState.Minimized
+                PumpUntil(Function() Not Main.Visible)
+                Assert.False(Main.Visible)
+                CallPrivate(Main, "System_tray_icon_Click")
+                Assert.True(Main.Visible)
             End Sub)
     End Sub
 End Class

@@ -80,10 +80,20 @@ Module Ui
 
     ''' <summary>The list as the Clear button leaves it, then the given texts copied in order.</summary>
     Public Sub StartWith(ParamArray texts As String())
+        If Not Main.Visible Then CallPrivate(Main, "System_tray_icon_Click")
         CallPrivate(Main, "Clear_button_Click")
         For Each copied In texts
             CopyFromOutside(copied)
         Next
+    End Sub
+
+    ''' <summary>Lets the window manager answer, for at most five seconds.</summary>
+    Public Sub PumpUntil(ByVal done As Func(Of Boolean))
+        Dim limit = Date.Now.AddSeconds(5)
+        Do Until done() Or Date.Now > limit
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
     End Sub
 
     Public Function Rows() As String()
