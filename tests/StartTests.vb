@@ -1,11 +1,10 @@
-Imports System.Threading
 Imports aClipboard_Manager.My
 
 Public Class StartTests
     ''' <summary>Starts a new MainForm on a thread of its own, as a new copy of the program.</summary>
     Private Shared Function StartAndRead(ByVal clipboardText As String) As Object()
         Dim seen As Object() = Nothing
-        Dim t As New Thread(Sub()
+        OnNewThread(Sub()
                                 If clipboardText = "" Then Clipboard.Clear() Else Clipboard.SetText(clipboardText)
                                 Dim form = MyProject.Forms.MainForm
                                 form.Show()
@@ -13,9 +12,6 @@ Public Class StartTests
                                 seen = {String.Join("|", form.ClipboardList.Items.Cast(Of String)()), form.TextEdit.Text, form.ClipboardList.Enabled, form.TextEdit.Enabled}
                                 form.Dispose()
                             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
         Return seen
     End Function
 

@@ -49,6 +49,14 @@ Module Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
+    ''' <summary>Runs on a new STA thread, where My.Forms makes new forms, as in a new copy of the program.</summary>
+    Public Sub OnNewThread(ByVal body As ThreadStart)
+        Dim t As New Thread(body)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+    End Sub
+
     Public ReadOnly Property Main As MainForm
         Get
             Return MyProject.Forms.MainForm
@@ -95,6 +103,34 @@ Module Ui
             Thread.Sleep(20)
         Loop
     End Sub
+
+    ''' <summary>Answers the next message box with the button of that text, as a user would.</summary>
+    Public Sub AnswerMessageBox(ByVal answer As String)
+        Dim clicker As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler clicker.Tick, Sub()
+                                     For Each box In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToArray()
+                                         For Each button In box.Controls.OfType(Of Button)().Where(Function(b) b.Text = answer And box IsNot Main)
+                                             clicker.Dispose()
+                                             button.PerformClick()
+                                         Next
+                                     Next
+                                 End Sub
+        clicker.Start()
+    End Sub
+
+    ''' <summary>Opens Settings from the main window, with every setting at its default.</summary>
+    Public Function OpenSettings() As SettingsForm
+        MySettings.Default.Reset()
+        Customization.Get_data_from_storage()
+        Customization.Refresh_form()
+        CallPrivate(Main, "Settings_button_Click")
+        Return MyProject.Forms.SettingsForm
+    End Function
+
+    ''' <summary>The colour of a picture, each placeholder being one plain colour.</summary>
+    Public Function Colour(ByVal picture As Image) As Color
+        Return CType(picture, Bitmap).GetPixel(0, 0)
+    End Function
 
     Public Function Rows() As String()
         Return Main.ClipboardList.Items.Cast(Of String)().ToArray()
