@@ -140,21 +140,18 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Hide_after_startup_starts_in_the_tray()
-        MySettings.Default.StartupHide = True
-        Try
-            Dim seen As Boolean() = Nothing
-            OnNewThread(Sub()
-                            Dim form = MyProject.Forms.MainForm
-                            form.Show()
-                            PumpUntil(Function() Not form.Visible)
-                            Dim hidden = Not form.Visible And form.System_tray_icon.Visible
-                            CallPrivate(form, "System_tray_icon_Click")
-                            seen = {hidden, form.Visible}
-                            form.Dispose()
-                        End Sub)
-            Assert.Equal({True, True}, seen)
-        Finally
-            MySettings.Default.StartupHide = False
-        End Try
+        Dim seen As Boolean() = Nothing
+        OnNewThread(Sub()
+                        MySettings.Default.StartupHide = True
+                        Dim form = MyProject.Forms.MainForm
+                        form.Show()
+                        PumpUntil(Function() Not form.Visible)
+                        Dim hidden = Not form.Visible And form.System_tray_icon.Visible
+                        CallPrivate(form, "System_tray_icon_Click")
+                        seen = {hidden, form.Visible}
+                        form.Dispose()
+                        MySettings.Default.StartupHide = False
+                    End Sub)
+        Assert.Equal({True, True}, seen)
     End Sub
 End Class

@@ -50,11 +50,14 @@ Module Ui
     End Sub
 
     ''' <summary>Runs on a new STA thread, where My.Forms makes new forms, as in a new copy of the program.</summary>
+    ''' <remarks>The forms' thread waits meanwhile, since the X11 driver takes one thread at a time.</remarks>
     Public Sub OnNewThread(ByVal body As ThreadStart)
-        Dim t As New Thread(body)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
+        Run(Sub()
+                Dim t As New Thread(body)
+                t.SetApartmentState(ApartmentState.STA)
+                t.Start()
+                t.Join()
+            End Sub)
     End Sub
 
     Public ReadOnly Property Main As MainForm
