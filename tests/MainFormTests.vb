@@ -85,6 +85,22 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub Editing_to_a_text_listed_below_keeps_the_edited_row_selected()
+        Run(Sub()
+                StartWith("A", "B", "C")
+                Main.ClipboardList.SelectedIndex = 0
+                CallPrivate(Main, "ClipboardList_MouseUp")
+                Main.TextEdit.Focus()
+                Application.DoEvents()
+                Main.TextEdit.Text = "C"
+                CallPrivate(Main, "TextEdit_LostFocus")
+                Assert.Equal({"C", "B"}, Rows())
+                Assert.Equal({"C", "B"}, Hidden().Items.Cast(Of String)())
+                Assert.Equal(0, Main.ClipboardList.SelectedIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Copy_button_adds_the_edited_text_once()
         Run(Sub()
                 StartWith("x")

@@ -139,6 +139,19 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub Each_font_step_sizes_the_list_and_the_editor()
+        Run(Sub()
+                Dim settings = OpenSettings()
+                For n = 0 To 9
+                    settings.Font_SizeBar.Value = n
+                    CallPrivate(settings, "Font_SizeBar_Scroll")
+                    Assert.Equal({8.0F + Math.Min(n, 8) + If(n = 9, 1, 0), 8.0F + n \ 2}, {Main.ClipboardList.Font.Size, Main.TextEdit.Font.Size})
+                Next
+                settings.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Hide_after_startup_starts_in_the_tray()
         Dim seen As Boolean() = Nothing
         OnNewThread(Sub()

@@ -63,6 +63,21 @@ Public Class SupportIntroTests
     End Sub
 
     <Fact>
+    Public Sub Each_numbered_spot_shows_its_topic()
+        Run(Sub()
+                Dim intro = MyProject.Forms.IntroForm
+                intro.Show()
+                Dim spots = {New Point(28, 15), New Point(187, 108), New Point(157, 50), New Point(194, 63), New Point(126, 253), New Point(194, 253), New Point(63, 253)}
+                For topic = 0 To 6
+                    CallPrivate(intro, "Intro_Picture1_MouseMove", intro.Intro_Picture1, New MouseEventArgs(MouseButtons.None, 0, spots(topic).X, spots(topic).Y, 0))
+                    CallPrivate(intro, "Intro_Picture1_Click")
+                    Assert.StartsWith("    " & topic & ". ", intro.HelpTextTitle.Text)
+                Next
+                intro.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Introduction_icon_plays_forward_then_back_and_closing_restores_the_main_window()
         Run(Sub()
                 Dim intro = MyProject.Forms.IntroForm
