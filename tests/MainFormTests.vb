@@ -60,15 +60,20 @@ Public Class MainFormTests
             End Sub)
     End Sub
 
+    ''' <summary>Types into TextEdit after a click on the row, as a user would.</summary>
+    Private Shared Sub TypeOver(ByVal row As Integer, ByVal text As String)
+        Main.ClipboardList.SelectedIndex = row
+        CallPrivate(Main, "ClipboardList_MouseUp")
+        Main.TextEdit.Focus()
+        Application.DoEvents()
+        Main.TextEdit.Text = text
+    End Sub
+
     <Fact>
     Public Sub Editing_replaces_the_row_and_removes_its_duplicate()
         Run(Sub()
                 StartWith("A", "B", "C")
-                Main.ClipboardList.SelectedIndex = 1
-                CallPrivate(Main, "ClipboardList_MouseUp")
-                Main.TextEdit.Focus()
-                Application.DoEvents()
-                Main.TextEdit.Text = "A"
+                TypeOver(1, "A")
                 Assert.True(Main.Copy_button.Visible)
                 CallPrivate(Main, "TextEdit_LostFocus")
                 Assert.Equal({"A", "C"}, Rows())
@@ -76,9 +81,7 @@ Public Class MainFormTests
                 Assert.Equal("A", Clipboard.GetText())
                 Assert.False(Main.Copy_button.Visible)
 
-                Main.TextEdit.Focus()
-                Application.DoEvents()
-                Main.TextEdit.Text = ""
+                TypeOver(0, "")
                 CallPrivate(Main, "TextEdit_LostFocus")
                 Assert.Equal("A", Main.TextEdit.Text)
             End Sub)
@@ -88,11 +91,7 @@ Public Class MainFormTests
     Public Sub Editing_to_a_text_listed_below_keeps_the_edited_row_selected()
         Run(Sub()
                 StartWith("A", "B", "C")
-                Main.ClipboardList.SelectedIndex = 0
-                CallPrivate(Main, "ClipboardList_MouseUp")
-                Main.TextEdit.Focus()
-                Application.DoEvents()
-                Main.TextEdit.Text = "C"
+                TypeOver(0, "C")
                 CallPrivate(Main, "TextEdit_LostFocus")
                 Assert.Equal({"C", "B"}, Rows())
                 Assert.Equal({"C", "B"}, Hidden().Items.Cast(Of String)())
