@@ -452,7 +452,7 @@ Public Class MainForm
     End Sub
 
     Private Function IsProcessRunning(ByVal name As String) As Boolean
-        For Each clsProcess As Process In Process.GetProcesses()
+        For Each clsProcess As Process In Process.GetProcessesByName(name)
             If clsProcess.ProcessName.Equals(name) = True Then
                 ' The count includes this process. A second match means another copy is already
                 ' running.
