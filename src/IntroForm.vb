@@ -284,6 +284,6 @@ Public Class IntroForm
     Private Sub IntroForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Reading My.Forms.MainForm creates its default instance if none exists.
         My.Forms.MainForm.WindowState = FormWindowState.Normal
-        My.Forms.MainForm.Focus()
+        My.Forms.MainForm.Activate()
     End Sub
 End Class

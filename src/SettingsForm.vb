@@ -160,7 +160,7 @@ Public Class SettingsForm
             Refresh_form_font()
         End If
         ' MainForm gets focus back on both the saved path and the cancelled path.
-        MainForm.Focus()
+        MainForm.Activate()
     End Sub
 
 #End Region

@@ -115,6 +115,6 @@ Public Class SupportForm
     End Sub
 
     Private Sub SupportForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Forms.MainForm.Focus()
+        My.Forms.MainForm.Activate()
     End Sub
 End Class
