@@ -11,6 +11,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub Changes_preview_live_and_Save_keeps_them()
         Run(Sub()
+                Dim another = ActivateAnother()
                 Dim settings = OpenSettings()
                 Dim scale = Customization.FormScale
                 settings.Startup_SizeBar.Value = 3
@@ -32,6 +33,8 @@ Public Class SettingsTests
                 CallPrivate(settings, "Save_Button_Click")
 
                 Assert.True(settings.IsDisposed)
+                Assert.True(MainIsActiveAgain())
+                another.Dispose()
                 MySettings.Default.Reload()
                 With MySettings.Default
                     Assert.Equal(New Object() {9, True, True, 20, 5, 4, True, True},

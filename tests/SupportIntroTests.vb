@@ -12,6 +12,7 @@ Public Class SupportIntroTests
     <Fact>
     Public Sub Support_window_shows_the_program_and_its_links()
         Run(Sub()
+                Dim another = ActivateAnother()
                 CallPrivate(Main, "Support_button_Click")
                 Dim support = MyProject.Forms.SupportForm
                 Assert.Equal("aClipboard Manager", support.TitleLabel.Text)
@@ -32,6 +33,8 @@ Public Class SupportIntroTests
                 MyProject.Forms.IntroForm.Close()
                 CallPrivate(support, "Close_button_Click")
                 Assert.True(support.IsDisposed)
+                Assert.True(MainIsActiveAgain())
+                another.Dispose()
             End Sub)
     End Sub
 
@@ -80,6 +83,7 @@ Public Class SupportIntroTests
     <Fact>
     Public Sub Introduction_icon_plays_forward_then_back_and_closing_restores_the_main_window()
         Run(Sub()
+                Dim another = ActivateAnother()
                 Dim intro = MyProject.Forms.IntroForm
                 intro.Show()
                 TickUntilStopped(intro, intro.Animator_starter, "Animator_starter_Tick")
@@ -93,6 +97,8 @@ Public Class SupportIntroTests
                 intro.Close()
                 Assert.Equal(FormWindowState.Normal, Main.WindowState)
                 PumpUntil(Function() Main.Visible)
+                Assert.True(MainIsActiveAgain())
+                another.Dispose()
             End Sub)
     End Sub
 End Class

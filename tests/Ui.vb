@@ -107,6 +107,21 @@ Module Ui
         Loop
     End Sub
 
+    ''' <summary>Shows another window and lets the window manager activate it, as when the user works in another program.</summary>
+    Public Function ActivateAnother() As Form
+        Dim another As New Form With {.Text = "Another program"}
+        another.Show()
+        another.Activate()
+        PumpUntil(Function() Form.ActiveForm Is another)
+        Return another
+    End Function
+
+    ''' <summary>Whether the window manager made the main window the active one again.</summary>
+    Public Function MainIsActiveAgain() As Boolean
+        PumpUntil(Function() Form.ActiveForm Is Main)
+        Return Form.ActiveForm Is Main
+    End Function
+
     ''' <summary>Answers the next message box with the button of that text, as a user would.</summary>
     Public Sub AnswerMessageBox(ByVal answer As String)
         Dim clicker As New System.Windows.Forms.Timer With {.Interval = 100}
