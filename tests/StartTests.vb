@@ -20,4 +20,18 @@ Public Class StartTests
         Assert.Equal(New Object() {"copied before start", "copied before start", True, True}, StartAndRead("copied before start"))
         Assert.Equal(New Object() {"<No clipboard found>", "<No clipboard found>", False, False}, StartAndRead(""))
     End Sub
+
+    <Fact>
+    Public Sub Start_copes_with_programs_that_end_while_it_looks_for_another_copy()
+        ' A shell loop starts and ends processes all the while, as on a busy machine.
+        Using busy = Process.Start("/bin/sh", "-c ""while :; do /bin/true; done""")
+            Try
+                For i = 1 To 20
+                    Assert.Equal("copied before start", StartAndRead("copied before start")(0))
+                Next
+            Finally
+                busy.Kill()
+            End Try
+        End Using
+    End Sub
 End Class
