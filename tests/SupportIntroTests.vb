@@ -41,6 +41,7 @@ Public Class SupportIntroTests
     <Fact>
     Public Sub Introduction_shows_each_topic_and_grows_once()
         Run(Sub()
+                Dim another = ActivateAnother()
                 Dim intro = MyProject.Forms.IntroForm
                 intro.Show()
                 Dim centre = intro.Top + intro.Height / 2
@@ -62,6 +63,8 @@ Public Class SupportIntroTests
                 Assert.StartsWith("    0. About", intro.HelpTextTitle.Text)
                 Assert.False(intro.Intro_move_grow.Enabled)
                 intro.Close()
+                Assert.True(MainIsActiveAgain())
+                another.Dispose()
             End Sub)
     End Sub
 
@@ -83,7 +86,6 @@ Public Class SupportIntroTests
     <Fact>
     Public Sub Introduction_icon_plays_forward_then_back_and_closing_restores_the_main_window()
         Run(Sub()
-                Dim another = ActivateAnother()
                 Dim intro = MyProject.Forms.IntroForm
                 intro.Show()
                 TickUntilStopped(intro, intro.Animator_starter, "Animator_starter_Tick")
@@ -97,8 +99,6 @@ Public Class SupportIntroTests
                 intro.Close()
                 Assert.Equal(FormWindowState.Normal, Main.WindowState)
                 PumpUntil(Function() Main.Visible)
-                Assert.True(MainIsActiveAgain())
-                another.Dispose()
             End Sub)
     End Sub
 End Class

@@ -107,8 +107,9 @@ Module Ui
         Loop
     End Sub
 
-    ''' <summary>Shows another window and lets the window manager activate it, as when the user works in another program.</summary>
+    ''' <summary>With the main window shown, shows another window and lets the window manager activate it, as when the user works in another program.</summary>
     Public Function ActivateAnother() As Form
+        If Not Main.Visible Then CallPrivate(Main, "System_tray_icon_Click")
         Dim another As New Form With {.Text = "Another program"}
         another.Show()
         another.Activate()
