@@ -116,6 +116,10 @@ Public Class MainForm
         End If
     End Sub
 
+    Private Sub MainForm_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        System_tray_icon.Visible = False
+    End Sub
+
     Private Sub MainForm_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Resize
         ' Resize is ignored while hidden. Minimizing or maximizing a shown window sends it to the
         ' tray.

@@ -34,4 +34,17 @@ Public Class StartTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Closing_the_main_window_hides_its_tray_icon()
+        Dim iconShown As Boolean = True
+        OnNewThread(Sub()
+                        Dim form = MyProject.Forms.MainForm
+                        form.Show()
+                        Application.DoEvents()
+                        form.Close()
+                        iconShown = form.System_tray_icon.Visible
+                    End Sub)
+        Assert.False(iconShown)
+    End Sub
 End Class
