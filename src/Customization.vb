@@ -165,17 +165,17 @@ Module Customization
             ' NumericUpDown.Value is Decimal, so the pixel distance is converted to Decimal for
             ' the subtraction and back to Int32. For example, a 1920x1040 working area, a 250x380
             ' form and offsets of 10 give Left 1660 and Top 650.
-            MainForm.Left = CType(CType(Screen.PrimaryScreen.WorkingArea.Width - MainForm.Width, Decimal) - SettingsForm.StartupPositionX_NumericUpDown.Value, Int32)
-            MainForm.Top = CType(CType(Screen.PrimaryScreen.WorkingArea.Height - MainForm.Height, Decimal) - SettingsForm.StartupPositionY_NumericUpDown.Value, Int32)
+            MainForm.Left = CType(CType(Screen.PrimaryScreen.WorkingArea.Right - MainForm.Width, Decimal) - SettingsForm.StartupPositionX_NumericUpDown.Value, Int32)
+            MainForm.Top = CType(CType(Screen.PrimaryScreen.WorkingArea.Bottom - MainForm.Height, Decimal) - SettingsForm.StartupPositionY_NumericUpDown.Value, Int32)
         ElseIf SettingsForm.Left_Bottom_button.Enabled = False Then
-            MainForm.Left = SettingsForm.StartupPositionX_NumericUpDown.Value
-            MainForm.Top = CType(CType(Screen.PrimaryScreen.WorkingArea.Height - MainForm.Height, Decimal) - SettingsForm.StartupPositionY_NumericUpDown.Value, Int32)
+            MainForm.Left = Screen.PrimaryScreen.WorkingArea.Left + SettingsForm.StartupPositionX_NumericUpDown.Value
+            MainForm.Top = CType(CType(Screen.PrimaryScreen.WorkingArea.Bottom - MainForm.Height, Decimal) - SettingsForm.StartupPositionY_NumericUpDown.Value, Int32)
         ElseIf SettingsForm.Right_Top_button.Enabled = False Then
-            MainForm.Left = CType(CType(Screen.PrimaryScreen.WorkingArea.Width - MainForm.Width, Decimal) - SettingsForm.StartupPositionX_NumericUpDown.Value, Int32)
-            MainForm.Top = SettingsForm.StartupPositionY_NumericUpDown.Value
+            MainForm.Left = CType(CType(Screen.PrimaryScreen.WorkingArea.Right - MainForm.Width, Decimal) - SettingsForm.StartupPositionX_NumericUpDown.Value, Int32)
+            MainForm.Top = Screen.PrimaryScreen.WorkingArea.Top + SettingsForm.StartupPositionY_NumericUpDown.Value
         Else
-            MainForm.Left = SettingsForm.StartupPositionX_NumericUpDown.Value
-            MainForm.Top = SettingsForm.StartupPositionY_NumericUpDown.Value
+            MainForm.Left = Screen.PrimaryScreen.WorkingArea.Left + SettingsForm.StartupPositionX_NumericUpDown.Value
+            MainForm.Top = Screen.PrimaryScreen.WorkingArea.Top + SettingsForm.StartupPositionY_NumericUpDown.Value
         End If
     End Sub
 

@@ -2,7 +2,7 @@ Public Class IntroForm
     Dim animator_var As Integer = 0
     Dim animator_starter_var As Integer = 0
     '----------------------------Variables---------------------------
-    Dim circled_number_focused As Integer = 0
+    Dim circled_number_focused As Integer = -1
     ''' <summary>
     ''' -1 means no topic has been clicked, which keeps the picture on its plain image.
     ''' </summary>
@@ -170,8 +170,8 @@ Public Class IntroForm
     End Sub
 
     Private Sub Intro_Picture1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Intro_Picture1.Click
-        ' MouseMove resets circled_number_focused to 0 whenever the pointer is off every spot, so
-        ' a click anywhere else on the picture also shows topic 0.
+        ' MouseMove sets circled_number_focused to -1 whenever the pointer is off every spot, so
+        ' a click anywhere else on the picture shows no topic.
         If circled_number_focused = 0 Then
             HelpTextTitle.Text = TitleString & "0. About aClipboard Manager"
             HelpText.Text = HelpString & "aClipboard Manager manages text clipboards in an easy way. Users do not need any practice to be comfortable with aClipboard Manager because it is an easy-to-use program. In fact, aClipboard Manager has been created for the developer's own purposes. But it is better to distribute aClipboard Manager among others so that many users can be benefited by using aClipboard Manager." & Environment.NewLine & Environment.NewLine & "Again, aClipboard Manager is a free program developed by Sam Rivers. Users can use aClipboard Manager for any purpose at free of cost."
@@ -277,7 +277,7 @@ Public Class IntroForm
                 Intro_Picture1.Image = My.Resources.Intro_Picture1_None
             End If
             Intro_Picture1.Cursor = Cursors.Default
-            circled_number_focused = 0
+            circled_number_focused = -1
         End If
     End Sub
 

@@ -407,9 +407,10 @@ Public Class MainForm
         Copy_button.Visible = False
         If TextEdit.Text <> "" Then
             Clipboard.SetDataObject((New DataObject(TextEdit.Text)), True, ClipboardSet_retryTimes, ClipboardSet_delay)
-            ' The edited text takes the place of the clipboard text so that the duplicate check
-            ' and the add use it.
+            ' The edited text takes the place of the clipboard text, as plain text, so that the
+            ' duplicate check and the add use it and no earlier RTF.
             ClipboardTextPlain = TextEdit.Text
+            ClipboardTextTypePlain = True
             Clipboard_add_without_duplicate()
         Else
             TextEdit.Text = ClipboardList.SelectedItem.ToString()

@@ -103,9 +103,15 @@ Public Class MainFormTests
     Public Sub Copy_button_adds_the_edited_text_once()
         Run(Sub()
                 StartWith("x")
+                Dim data As New DataObject
+                data.SetData(DataFormats.Rtf, "{\rtf1 x}")
+                data.SetData(DataFormats.UnicodeText, "x")
+                Clipboard.SetDataObject(data, True)
+                CallPrivate(Main, "ClipboardRefresh_timer_Tick")
                 Main.TextEdit.Text = "x edited"
                 CallPrivate(Main, "Copy_button_Click")
                 Assert.Equal({"x", "x edited"}, Rows())
+                Assert.Equal({"{\rtf1 x}", "x edited"}, Hidden().Items.Cast(Of String)())
                 Assert.Equal(1, Main.ClipboardList.SelectedIndex)
                 Assert.Equal("x edited", Clipboard.GetText())
 
