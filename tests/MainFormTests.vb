@@ -26,11 +26,7 @@ Public Class MainFormTests
     Public Sub Polling_keeps_the_rtf_and_skips_an_empty_clipboard()
         Run(Sub()
                 StartWith("plain")
-                Dim data As New DataObject
-                data.SetData(DataFormats.Rtf, "{\rtf1 styled}")
-                data.SetData(DataFormats.UnicodeText, "styled")
-                Clipboard.SetDataObject(data, True)
-                CallPrivate(Main, "ClipboardRefresh_timer_Tick")
+                CopyFromOutside("styled", "{\rtf1 styled}")
                 Assert.Equal({"plain", "styled"}, Rows())
                 Assert.Equal({"plain", "{\rtf1 styled}"}, Hidden().Items.Cast(Of String)())
 
@@ -103,11 +99,7 @@ Public Class MainFormTests
     Public Sub Copy_button_adds_the_edited_text_once()
         Run(Sub()
                 StartWith("x")
-                Dim data As New DataObject
-                data.SetData(DataFormats.Rtf, "{\rtf1 x}")
-                data.SetData(DataFormats.UnicodeText, "x")
-                Clipboard.SetDataObject(data, True)
-                CallPrivate(Main, "ClipboardRefresh_timer_Tick")
+                CopyFromOutside("x", "{\rtf1 x}")
                 Main.TextEdit.Text = "x edited"
                 CallPrivate(Main, "Copy_button_Click")
                 Assert.Equal({"x", "x edited"}, Rows())

@@ -82,9 +82,15 @@ Module Ui
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
-    ''' <summary>Puts text on the clipboard, as another program would, and lets MainForm poll it.</summary>
-    Public Sub CopyFromOutside(ByVal text As String)
-        Clipboard.SetText(text)
+    ''' <summary>Puts text, with its RTF when one is given, on the clipboard, as another program would, and lets MainForm poll it.</summary>
+    Public Sub CopyFromOutside(ByVal text As String, Optional ByVal rtf As String = Nothing)
+        If rtf Is Nothing Then
+            Clipboard.SetText(text)
+        Else
+            Dim data As New DataObject(DataFormats.Rtf, rtf)
+            data.SetData(DataFormats.UnicodeText, text)
+            Clipboard.SetDataObject(data, True)
+        End If
         Main.ClipboardRefresh_timer.Enabled = True
         CallPrivate(Main, "ClipboardRefresh_timer_Tick")
     End Sub
