@@ -162,16 +162,16 @@ Module Customization
 
     Public Sub Refresh_form_position()
         If SettingsForm.Right_Bottom_button.Enabled = False Then
-            ' NumericUpDown.Value is Decimal, so the pixel distance is converted to Decimal for
-            ' the subtraction and back to Int32. For example, a 1920x1040 working area, a 250x380
-            ' form and offsets of 10 give Left 1660 and Top 650.
-            MainForm.Left = CType(CType(Screen.PrimaryScreen.WorkingArea.Right - MainForm.Width, Decimal) - SettingsForm.StartupPositionX_NumericUpDown.Value, Int32)
-            MainForm.Top = CType(CType(Screen.PrimaryScreen.WorkingArea.Bottom - MainForm.Height, Decimal) - SettingsForm.StartupPositionY_NumericUpDown.Value, Int32)
+            ' NumericUpDown.Value is Decimal, so the result is Decimal and is converted to Integer
+            ' when it is assigned. For example, a 1920x1040 working area, a 250x380 form and
+            ' offsets of 10 give Left 1660 and Top 650.
+            MainForm.Left = Screen.PrimaryScreen.WorkingArea.Right - MainForm.Width - SettingsForm.StartupPositionX_NumericUpDown.Value
+            MainForm.Top = Screen.PrimaryScreen.WorkingArea.Bottom - MainForm.Height - SettingsForm.StartupPositionY_NumericUpDown.Value
         ElseIf SettingsForm.Left_Bottom_button.Enabled = False Then
             MainForm.Left = Screen.PrimaryScreen.WorkingArea.Left + SettingsForm.StartupPositionX_NumericUpDown.Value
-            MainForm.Top = CType(CType(Screen.PrimaryScreen.WorkingArea.Bottom - MainForm.Height, Decimal) - SettingsForm.StartupPositionY_NumericUpDown.Value, Int32)
+            MainForm.Top = Screen.PrimaryScreen.WorkingArea.Bottom - MainForm.Height - SettingsForm.StartupPositionY_NumericUpDown.Value
         ElseIf SettingsForm.Right_Top_button.Enabled = False Then
-            MainForm.Left = CType(CType(Screen.PrimaryScreen.WorkingArea.Right - MainForm.Width, Decimal) - SettingsForm.StartupPositionX_NumericUpDown.Value, Int32)
+            MainForm.Left = Screen.PrimaryScreen.WorkingArea.Right - MainForm.Width - SettingsForm.StartupPositionX_NumericUpDown.Value
             MainForm.Top = Screen.PrimaryScreen.WorkingArea.Top + SettingsForm.StartupPositionY_NumericUpDown.Value
         Else
             MainForm.Left = Screen.PrimaryScreen.WorkingArea.Left + SettingsForm.StartupPositionX_NumericUpDown.Value
