@@ -64,7 +64,7 @@ Public Class SupportForm
         ElseIf animator_var = 4 Then
             IconBox.Image = My.Resources.text_editor4
         ElseIf animator_var = 5 Then
-            IconBox.Image = My.Resources.Text_editor5
+            IconBox.Image = My.Resources.text_editor5
         ElseIf animator_var = 6 Then
             IconBox.Image = My.Resources.text_editor6
         ElseIf animator_var = 7 Then
